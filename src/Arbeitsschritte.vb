@@ -1,0 +1,2 @@
+Public Partial Class Arbeitsschritte
+End Class
