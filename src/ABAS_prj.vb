@@ -1,0 +1,3 @@
+Public Class ABAS_prj
+
+End Class

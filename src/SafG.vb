@@ -1,0 +1,3 @@
+Public Class SafG
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Wkz
+
+End Class
