@@ -43,9 +43,11 @@ Partial Class Kalk_AS
         Me.ComboBox14 = New System.Windows.Forms.ComboBox()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.ComboBox4 = New System.Windows.Forms.ComboBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.tabSt2 = New System.Windows.Forms.TabPage()
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.CheckBox29 = New System.Windows.Forms.CheckBox()
         Me.Label74 = New System.Windows.Forms.Label()
         Me.CheckBox30 = New System.Windows.Forms.CheckBox()
@@ -198,6 +200,8 @@ Partial Class Kalk_AS
         Me.TabControl1.SuspendLayout()
         Me.tabSt1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tabSt2.SuspendLayout()
         Me.tabSt3.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
@@ -421,6 +425,7 @@ Partial Class Kalk_AS
         Me.tabSt1.Controls.Add(Me.ComboBox14)
         Me.tabSt1.Controls.Add(Me.Label21)
         Me.tabSt1.Controls.Add(Me.PictureBox1)
+        Me.tabSt1.Controls.Add(Me.PictureBox2)
         Me.tabSt1.Controls.Add(Me.ComboBox4)
         Me.tabSt1.Controls.Add(Me.Label4)
         Me.tabSt1.Location = New System.Drawing.Point(4, 22)
@@ -719,6 +724,16 @@ Partial Class Kalk_AS
         Me.PictureBox1.TabIndex = 2
         Me.PictureBox1.TabStop = False
         '
+        'PictureBox2
+        '
+        Me.PictureBox2.Image = CType(resources.GetObject("PictureBox2.Image"), System.Drawing.Image)
+        Me.PictureBox2.Location = New System.Drawing.Point(499, 236)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(30, 30)
+        Me.PictureBox2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PictureBox2.TabIndex = 29
+        Me.PictureBox2.TabStop = False
+        '
         'ComboBox4
         '
         Me.ComboBox4.FormattingEnabled = True
@@ -739,6 +754,7 @@ Partial Class Kalk_AS
         '
         'tabSt2
         '
+        Me.tabSt2.Controls.Add(Me.PictureBox3)
         Me.tabSt2.Controls.Add(Me.CheckBox29)
         Me.tabSt2.Controls.Add(Me.Label74)
         Me.tabSt2.Controls.Add(Me.CheckBox30)
@@ -791,6 +807,16 @@ Partial Class Kalk_AS
         Me.tabSt2.TabIndex = 2
         Me.tabSt2.Text = "Step 2: Ausstattung"
         Me.tabSt2.UseVisualStyleBackColor = True
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.Image = CType(resources.GetObject("PictureBox3.Image"), System.Drawing.Image)
+        Me.PictureBox3.Location = New System.Drawing.Point(499, 236)
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(30, 30)
+        Me.PictureBox3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PictureBox3.TabIndex = 29
+        Me.PictureBox3.TabStop = False
         '
         'CheckBox29
         '
@@ -2100,6 +2126,8 @@ Partial Class Kalk_AS
         Me.tabSt1.ResumeLayout(False)
         Me.tabSt1.PerformLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tabSt2.ResumeLayout(False)
         Me.tabSt2.PerformLayout()
         Me.tabSt3.ResumeLayout(False)
@@ -2159,6 +2187,8 @@ Partial Class Kalk_AS
     Friend WithEvents ComboBox14 As System.Windows.Forms.ComboBox
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents tabSt2 As System.Windows.Forms.TabPage

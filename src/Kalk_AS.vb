@@ -11,12 +11,12 @@ Partial Public Class Kalk_AS
         ABAS_prj.ShowDialog()
     End Sub
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         ' Indices are zero-based, so 1 selects the second tab.
         TabControl1.SelectedIndex = 1
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         TabControl1.SelectedIndex = 2
     End Sub
 
