@@ -168,7 +168,7 @@ Module Create_Workdump
         ' The loop stops at the first empty cell in column D, so data rows must run without gaps
         ' from row 2. Rows are cleared rather than deleted, so row numbers stay fixed while y
         ' advances.
-        While WkBk.Worksheets(SheetName6).Cells(y, 4).Value <> ""
+        While WkBk.Worksheets(SheetName6).Cells(y, 4).Value & "" <> ""
             If WkBk.Worksheets(SheetName6).Cells(y, 4).Value = 0 Then
                 WkBk.Worksheets(SheetName6).Rows(y).EntireRow.Clear
             End If
@@ -221,7 +221,7 @@ Module Create_Workdump
 
 
         y = 2
-        While WkBk.Worksheets(SheetName6).Cells(y, 6).Value <> ""
+        While WkBk.Worksheets(SheetName6).Cells(y, 6).Value & "" <> ""
             If WkBk.Worksheets(SheetName6).Cells(y, 6).Value = 0 Then
                 WkBk.Worksheets(SheetName6).Rows(y).EntireRow.Clear
             End If
