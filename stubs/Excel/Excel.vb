@@ -175,7 +175,8 @@ Public Class Range
         For Each row As IRow In Owner.Sheet
             If row.RowNum + 1 < FirstRow OrElse row.RowNum + 1 > LastRow Then Continue For
             For column = FirstColumn To LastColumn
-                If Owner.Cells(row.RowNum + 1, column).Value?.ToString() = What Then Return Owner.Cells(row.RowNum + 1, column)
+                Dim cell = Owner.Cells(row.RowNum + 1, column)
+                If cell.Value?.ToString() = What Then Return cell
             Next
         Next
         Return Nothing
