@@ -62,7 +62,8 @@ Public Class WorkdumpTests
     Public Sub Functest01BuildsTheTrimmedWorkdumpRightAfterWorkfield()
         WriteDb(6, 14, 25, {2, 3, 0, 1}, {1, 0, 2, 1})
         Dim before = IO.File.ReadAllBytes(File)
-        Dim workfield = Enumerable.Range(0, 5).Select(Function(r) Text(New NPOI.HSSF.UserModel.HSSFWorkbook(New IO.MemoryStream(before)).GetSheet("Workfield").GetRow(r))).ToArray()
+        Dim original = New NPOI.HSSF.UserModel.HSSFWorkbook(New IO.MemoryStream(before)).GetSheet("Workfield")
+        Dim workfield = Enumerable.Range(0, 5).Select(Function(r) Text(original.GetRow(r))).ToArray()
         Using main As New Kalk_AS()
             Click(main.TabPage2.Controls.Find("Button12", True).Single())
         End Using
