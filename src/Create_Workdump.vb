@@ -24,6 +24,7 @@ Module Create_Workdump
         file1 = "C:\tmp_prog\KALK_AS\db.xls"
 
         Dim y As Integer
+        Dim lastrow As Integer
         Dim sf As String
         Dim s As String
         Dim kol As String
@@ -174,6 +175,9 @@ Module Create_Workdump
             End If
             y = y + 1
         End While
+        ' The rows cleared above leave gaps in column F, so the GHE loop below runs at least to
+        ' the row where this loop stopped.
+        lastrow = y
 
 
         ' F1:J1 means positions after the eight-column shift above.
@@ -221,7 +225,7 @@ Module Create_Workdump
 
 
         y = 2
-        While WkBk.Worksheets(SheetName6).Cells(y, 6).Value & "" <> ""
+        While y < lastrow OrElse WkBk.Worksheets(SheetName6).Cells(y, 6).Value & "" <> ""
             If WkBk.Worksheets(SheetName6).Cells(y, 6).Value = 0 Then
                 WkBk.Worksheets(SheetName6).Rows(y).EntireRow.Clear
             End If

@@ -60,10 +60,10 @@ Public Class WorkdumpTests
 
     <Fact>
     Public Sub Functest01BuildsTheTrimmedWorkdumpRightAfterWorkfield()
-        WriteDb(6, 14, 25, {2, 3, 0, 1}, {1, 0, 2, 1})
+        WriteDb(6, 14, 25, {2, 3, 0, 1, 4}, {1, 0, 2, 0, 5})
         Dim before = IO.File.ReadAllBytes(File)
         Dim original = New NPOI.HSSF.UserModel.HSSFWorkbook(New IO.MemoryStream(before)).GetSheet("Workfield")
-        Dim workfield = Enumerable.Range(0, 5).Select(Function(r) Text(original.GetRow(r))).ToArray()
+        Dim workfield = Enumerable.Range(0, 6).Select(Function(r) Text(original.GetRow(r))).ToArray()
         Using main As New Kalk_AS()
             Click(main.TabPage2.Controls.Find("Button12", True).Single())
         End Using
@@ -76,12 +76,14 @@ Public Class WorkdumpTests
         Assert.Equal("PTH", sheet.GetRow(0).GetCell(3).ToString())
         Assert.Equal("GHE", sheet.GetRow(0).GetCell(5).ToString())
         Assert.Equal("LK1", sheet.GetRow(0).GetCell(12).ToString())
-        ' Row 2 stays; row 3 is cleared for GHE 0, row 4 for PTH 0; the GHE loop stops at row 4.
+        ' Rows 2 and 6 stay; rows 3 and 5 are cleared for GHE 0, row 4 for PTH 0: the GHE loop goes
+        ' on past the row that the PTH loop cleared.
         Assert.Equal(keep.Select(Function(c) workfield(1)(c)), Text(sheet.GetRow(1)))
-        Assert.Empty(Text(sheet.GetRow(2)).Where(Function(t) t <> ""))
-        Assert.Empty(Text(sheet.GetRow(3)).Where(Function(t) t <> ""))
-        Assert.Equal(keep.Select(Function(c) workfield(4)(c)), Text(sheet.GetRow(4)))
-        Assert.Equal(workfield, Enumerable.Range(0, 5).Select(Function(r) Text(book.GetSheet("Workfield").GetRow(r))))
+        For Each cleared In {2, 3, 4}
+            Assert.Empty(Text(sheet.GetRow(cleared)).Where(Function(t) t <> ""))
+        Next
+        Assert.Equal(keep.Select(Function(c) workfield(5)(c)), Text(sheet.GetRow(5)))
+        Assert.Equal(workfield, Enumerable.Range(0, 6).Select(Function(r) Text(book.GetSheet("Workfield").GetRow(r))))
         Assert.Equal(before, IO.File.ReadAllBytes(File))
     End Sub
 
