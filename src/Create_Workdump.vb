@@ -5,7 +5,6 @@ Module Create_Workdump
     ''' </summary>
     Public Function createworkdump()
 
-        Dim WkBk2 As Object
         Dim WkBk As Object
         Dim BOP_PTH As String
         Dim Base_fields_LK1 As String
@@ -25,19 +24,16 @@ Module Create_Workdump
 
         Dim y As Integer
         Dim lastrow As Integer
-        Dim sf As String
         Dim s As String
         Dim kol As String
         Dim xl As Object
-        Dim CELL As Object
         xl = CreateObject("Excel.Application")
         xl.Visible = True ' show excel
         ' The workbook is opened read-only, so the dump sheet cannot be saved back over db.xls. It
         ' exists only in this Excel session.
-        WkBk2 = xl.workbooks.Open(Filename:=file1, ReadOnly:=True)
+        WkBk = xl.workbooks.Open(Filename:=file1, ReadOnly:=True)
         'create dump
 
-        WkBk = WkBk2 'active workbook
         ' Copy with After places the copy right after Workfield and makes it the active sheet,
         ' which the rename on the next line relies on. The rename fails if a sheet named WORKdump
         ' already exists.
@@ -55,9 +51,7 @@ Module Create_Workdump
         ' Address(True, False) gives text such as "D$1", so Left(..., 1) is the column letter.
         ' This works because the search stays within single-letter columns. If PTH is not in
         ' D1:L1, Find returns Nothing and the Address call raises an error.
-        CELL = WkBk.Worksheets(SheetName6).Range("D1:L1").Find(What:=BOP_PTH).Address(True, False)
-        sf = CELL
-        s = Left(sf, 1)
+        s = Left(WkBk.Worksheets(SheetName6).Range("D1:L1").Find(What:=BOP_PTH).Address(True, False), 1)
         Select Case s
 
 
@@ -181,9 +175,7 @@ Module Create_Workdump
 
 
         ' F1:J1 means positions after the eight-column shift above.
-        CELL = WkBk.Worksheets(SheetName6).Range("F1:J1").Find(What:=Base_fields_GH1).Address(True, False)
-        sf = CELL
-        s = Left(sf, 1)
+        s = Left(WkBk.Worksheets(SheetName6).Range("F1:J1").Find(What:=Base_fields_GH1).Address(True, False), 1)
         Select Case s
 
 
@@ -235,9 +227,7 @@ Module Create_Workdump
 
         ' Positions here are after both earlier trims, which together moved later columns left by
         ' twelve.
-        CELL = WkBk.Worksheets(SheetName6).Range("M1:P1").Find(What:=Base_fields_LK1).Address(True, False)
-        sf = CELL
-        s = Left(sf, 1)
+        s = Left(WkBk.Worksheets(SheetName6).Range("M1:P1").Find(What:=Base_fields_LK1).Address(True, False), 1)
         Select Case s
 
 
